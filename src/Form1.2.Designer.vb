@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Fun As System.Windows.Forms.TabPage
+    Friend WithEvents Transport As System.Windows.Forms.TabPage
+    Friend WithEvents Host As System.Windows.Forms.TabPage
+    Friend WithEvents Other As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Button40 As System.Windows.Forms.Button
+    Friend WithEvents Button41 As System.Windows.Forms.Button
+    Friend WithEvents Button42 As System.Windows.Forms.Button
+    Friend WithEvents OpenFile1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Button61 As System.Windows.Forms.Button
+    Friend WithEvents Button68 As System.Windows.Forms.Button
+    Friend WithEvents Button67 As System.Windows.Forms.Button
+    Friend WithEvents Button66 As System.Windows.Forms.Button
+    Friend WithEvents Button65 As System.Windows.Forms.Button
+    Friend WithEvents Button64 As System.Windows.Forms.Button
+    Friend WithEvents Button63 As System.Windows.Forms.Button
+    Friend WithEvents Button62 As System.Windows.Forms.Button
+    Friend WithEvents Button72 As System.Windows.Forms.Button
+    Friend WithEvents Button71 As System.Windows.Forms.Button
+    Friend WithEvents Button70 As System.Windows.Forms.Button
+    Friend WithEvents Button69 As System.Windows.Forms.Button
+    Friend WithEvents Button78 As System.Windows.Forms.Button
+    Friend WithEvents Button77 As System.Windows.Forms.Button
+    Friend WithEvents Button76 As System.Windows.Forms.Button
+    Friend WithEvents Button75 As System.Windows.Forms.Button
+    Friend WithEvents Button74 As System.Windows.Forms.Button
+    Friend WithEvents Button73 As System.Windows.Forms.Button
+    Friend WithEvents Button81 As System.Windows.Forms.Button
+    Friend WithEvents Button80 As System.Windows.Forms.Button
+    Friend WithEvents Button79 As System.Windows.Forms.Button
+    Friend WithEvents Button82 As System.Windows.Forms.Button
+    Friend WithEvents Button90 As System.Windows.Forms.Button
+    Friend WithEvents Button89 As System.Windows.Forms.Button
+    Friend WithEvents Button88 As System.Windows.Forms.Button
+    Friend WithEvents Button87 As System.Windows.Forms.Button
+    Friend WithEvents Button86 As System.Windows.Forms.Button
+    Friend WithEvents Button85 As System.Windows.Forms.Button
+    Friend WithEvents Button84 As System.Windows.Forms.Button
+    Friend WithEvents Button83 As System.Windows.Forms.Button
+    Friend WithEvents Dance As System.Windows.Forms.TabPage
+    Friend WithEvents Button109 As System.Windows.Forms.Button
+End Class

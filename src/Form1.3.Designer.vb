@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button162 As System.Windows.Forms.Button
+    Friend WithEvents Button151 As System.Windows.Forms.Button
+    Friend WithEvents Button152 As System.Windows.Forms.Button
+    Friend WithEvents Button153 As System.Windows.Forms.Button
+    Friend WithEvents Button154 As System.Windows.Forms.Button
+    Friend WithEvents Button155 As System.Windows.Forms.Button
+    Friend WithEvents Button156 As System.Windows.Forms.Button
+    Friend WithEvents Button145 As System.Windows.Forms.Button
+    Friend WithEvents Button146 As System.Windows.Forms.Button
+    Friend WithEvents Button147 As System.Windows.Forms.Button
+    Friend WithEvents Button148 As System.Windows.Forms.Button
+    Friend WithEvents Button149 As System.Windows.Forms.Button
+    Friend WithEvents Button150 As System.Windows.Forms.Button
+    Friend WithEvents Button139 As System.Windows.Forms.Button
+    Friend WithEvents Button140 As System.Windows.Forms.Button
+    Friend WithEvents Button141 As System.Windows.Forms.Button
+    Friend WithEvents Button142 As System.Windows.Forms.Button
+    Friend WithEvents Button143 As System.Windows.Forms.Button
+    Friend WithEvents Button144 As System.Windows.Forms.Button
+    Friend WithEvents Button163 As System.Windows.Forms.Button
+    Friend WithEvents Button164 As System.Windows.Forms.Button
+    Friend WithEvents Button165 As System.Windows.Forms.Button
+    Friend WithEvents Button166 As System.Windows.Forms.Button
+    Friend WithEvents Button167 As System.Windows.Forms.Button
+    Friend WithEvents Button168 As System.Windows.Forms.Button
+    Friend WithEvents Button169 As System.Windows.Forms.Button
+    Friend WithEvents Button170 As System.Windows.Forms.Button
+    Friend WithEvents Button171 As System.Windows.Forms.Button
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Button189 As System.Windows.Forms.Button
+    Friend WithEvents Button190 As System.Windows.Forms.Button
+    Friend WithEvents Button191 As System.Windows.Forms.Button
+    Friend WithEvents Button192 As System.Windows.Forms.Button
+    Friend WithEvents Button193 As System.Windows.Forms.Button
+    Friend WithEvents Button194 As System.Windows.Forms.Button
+    Friend WithEvents Button183 As System.Windows.Forms.Button
+    Friend WithEvents Button184 As System.Windows.Forms.Button
+    Friend WithEvents Button185 As System.Windows.Forms.Button
+    Friend WithEvents Button186 As System.Windows.Forms.Button
+    Friend WithEvents Button187 As System.Windows.Forms.Button
+    Friend WithEvents Button188 As System.Windows.Forms.Button
+    Friend WithEvents Button177 As System.Windows.Forms.Button
+    Friend WithEvents Button178 As System.Windows.Forms.Button
+    Friend WithEvents Button179 As System.Windows.Forms.Button
+    Friend WithEvents Button180 As System.Windows.Forms.Button
+    Friend WithEvents Button181 As System.Windows.Forms.Button
+    Friend WithEvents Button182 As System.Windows.Forms.Button
+End Class
