@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     '------------------------------1组音效菜单文件名称----------------------------------
-    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         ' Every fixed-sound button builds its path from CurDir(), the process current directory at
         ' the moment of the click, not from a stored folder. If a file dialog has moved the
         ' current directory, these paths point at the new folder.
@@ -528,7 +528,7 @@ Partial Public Class Form1
 
     '------------------------------10组音效菜单文件名称----------------------------------
 
-    Private Sub Button172_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button182.Click, Button181.Click, Button180.Click, Button179.Click, Button178.Click, Button177.Click, Button194.Click, Button193.Click, Button192.Click, Button191.Click, Button190.Click, Button189.Click, Button188.Click, Button187.Click, Button186.Click, Button185.Click, Button184.Click, Button183.Click, Button176.Click, Button175.Click, Button174.Click, Button173.Click, Button172.Click
+    Private Sub Button172_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button182.Click, Button181.Click, Button180.Click, Button179.Click, Button178.Click, Button177.Click, Button194.Click, Button193.Click, Button192.Click, Button191.Click, Button190.Click, Button189.Click, Button188.Click, Button187.Click, Button186.Click, Button185.Click, Button184.Click, Button183.Click, Button176.Click, Button175.Click, Button174.Click, Button173.Click, Button172.Click, Button33.Click, Button34.Click, Button35.Click, Button36.Click, Button37.Click, Button38.Click, Button39.Click, Button40.Click, Button41.Click, Button42.Click, Button58.Click, Button59.Click, Button60.Click
         ' Handles the numbered custom buttons. Each one plays its own MP3 if the file exists and
         ' asks for one if it does not. A button only gets this behaviour if it is in this Handles
         ' list and also in the MouseUp list below.
@@ -582,7 +582,7 @@ Partial Public Class Form1
     ''' the right one.
     ''' </summary>
     Private Sub Button172_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
-       Button173.MouseUp, Button174.MouseUp, Button175.MouseUp, Button176.MouseUp, Button177.MouseUp, Button178.MouseUp, Button179.MouseUp, Button180.MouseUp, Button181.MouseUp, Button182.MouseUp, Button183.MouseUp, Button184.MouseUp, Button185.MouseUp, Button186.MouseUp, Button187.MouseUp, Button188.MouseUp, Button189.MouseUp, Button190.MouseUp, Button191.MouseUp, Button192.MouseUp, Button193.MouseUp, Button194.MouseUp, Button172.MouseUp
+       Button173.MouseUp, Button174.MouseUp, Button175.MouseUp, Button176.MouseUp, Button177.MouseUp, Button178.MouseUp, Button179.MouseUp, Button180.MouseUp, Button181.MouseUp, Button182.MouseUp, Button183.MouseUp, Button184.MouseUp, Button185.MouseUp, Button186.MouseUp, Button187.MouseUp, Button188.MouseUp, Button189.MouseUp, Button190.MouseUp, Button191.MouseUp, Button192.MouseUp, Button193.MouseUp, Button194.MouseUp, Button172.MouseUp, Button33.MouseUp, Button34.MouseUp, Button35.MouseUp, Button36.MouseUp, Button37.MouseUp, Button38.MouseUp, Button39.MouseUp, Button40.MouseUp, Button41.MouseUp, Button42.MouseUp
 
         ' The name is built the same way as in Button172_Click, so both handlers work on the same
         ' file. For example, Button180 gives CurDir() & "\180.mp3".
@@ -695,10 +695,10 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' A right-click on Button58, Button59 or Button60 opens the same dialog as the other custom
-    ''' buttons. The target name is set only by strMenuGroup, not taken from the button name.
+    ''' buttons. The target name is taken from the button name, as in Button172_MouseUp.
     ''' </summary>
     Private Sub Button58_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button58.MouseUp, Button59.MouseUp, Button60.MouseUp
-        Dim strMenuGroup As String = ""
+        Dim strMenuGroup As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             Dim FileName As String = ""
@@ -733,83 +733,83 @@ Partial Public Class Form1
         PlayByName(CurDir() & "\fangpi.mp3")
     End Sub
 
-    Private Sub Button195_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button195_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button195.Click
         PlayByName(CurDir() & "\net1.mp3")
     End Sub
 
-    Private Sub Button196_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button196_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button196.Click
         PlayByName(CurDir() & "\net2.mp3")
     End Sub
 
-    Private Sub Button197_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button197_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button197.Click
         PlayByName(CurDir() & "\net3.mp3")
     End Sub
 
-    Private Sub Button198_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button198_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button198.Click
         PlayByName(CurDir() & "\net4.mp3")
     End Sub
 
-    Private Sub Button199_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button199_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button199.Click
         PlayByName(CurDir() & "\net5.mp3")
     End Sub
 
-    Private Sub Button200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button200.Click
         PlayByName(CurDir() & "\net6.mp3")
     End Sub
 
-    Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button201.Click
         PlayByName(CurDir() & "\net7.mp3")
     End Sub
 
-    Private Sub Button208_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button208_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button208.Click
         PlayByName(CurDir() & "\net8.mp3")
     End Sub
 
-    Private Sub Button207_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button207_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button207.Click
         PlayByName(CurDir() & "\net9.mp3")
     End Sub
 
-    Private Sub Button206_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button206_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button206.Click
         PlayByName(CurDir() & "\net10.mp3")
     End Sub
 
-    Private Sub Button205_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button205_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button205.Click
         PlayByName(CurDir() & "\net11.mp3")
     End Sub
 
-    Private Sub Button204_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button204_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button204.Click
         PlayByName(CurDir() & "\net12.mp3")
     End Sub
 
-    Private Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button203.Click
         PlayByName(CurDir() & "\net13.mp3")
     End Sub
 
-    Private Sub Button202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button202_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button202.Click
         PlayByName(CurDir() & "\net14.mp3")
     End Sub
 
-    Private Sub Button215_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button215_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button215.Click
         PlayByName(CurDir() & "\net15.mp3")
     End Sub
 
-    Private Sub Button214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button214.Click
         PlayByName(CurDir() & "\net16.mp3")
     End Sub
 
-    Private Sub Button213_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button213_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button213.Click
         PlayByName(CurDir() & "\net17.mp3")
     End Sub
 
-    Private Sub Button212_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button212_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button212.Click
         PlayByName(CurDir() & "\net18.mp3")
     End Sub
 
-    Private Sub Button211_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button211_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button211.Click
         PlayByName(CurDir() & "\net19.mp3")
     End Sub
 
-    Private Sub Button210_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button210_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button210.Click
         PlayByName(CurDir() & "\net20.mp3")
     End Sub
 
