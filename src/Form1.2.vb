@@ -556,10 +556,9 @@ Partial Public Class Form1
                 ' FilterIndex is one-based, and 1 selects the only filter entry.
                 .FilterIndex = 1
                 .InitialDirectory = CurDir()
-                ' With RestoreDirectory False, browsing can leave the process current directory at
-                ' the folder the user picked from. Every CurDir() path built after that resolves
-                ' against that folder.
-                .RestoreDirectory = False
+                ' RestoreDirectory puts the process current directory back after the dialog, so a
+                ' file picked from another folder does not move the CurDir() every path is built on.
+                .RestoreDirectory = True
 
                 ' Call ShowDialog.   
 
@@ -598,7 +597,7 @@ Partial Public Class Form1
                 .Filter = "mp3 files (*.mp3)|*.mp3"          'mp3文件(*.mp3)|*.mp3
                 .FilterIndex = 1
                 .InitialDirectory = CurDir()
-                .RestoreDirectory = False
+                .RestoreDirectory = True
                 ' Call ShowDialog.   
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     ' The chosen file is copied to the name the left click plays, so the next left
@@ -634,7 +633,7 @@ Partial Public Class Form1
                 .Filter = "mp3 files (*.mp3)|*.mp3"          'mp3文件(*.mp3)|*.mp3
                 .FilterIndex = 1
                 .InitialDirectory = CurDir()
-                .RestoreDirectory = False
+                .RestoreDirectory = True
 
                 ' Call ShowDialog.   
 
@@ -668,7 +667,7 @@ Partial Public Class Form1
                 .Filter = "mp3 files (*.mp3)|*.mp3"          'mp3文件(*.mp3)|*.mp3
                 .FilterIndex = 1
                 .InitialDirectory = CurDir()
-                .RestoreDirectory = False
+                .RestoreDirectory = True
                 ' Call ShowDialog.   
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     ' On Cancel the existing file is left as it is.
@@ -710,7 +709,7 @@ Partial Public Class Form1
                 .Filter = "mp3 files (*.mp3)|*.mp3"          'mp3文件(*.mp3)|*.mp3
                 .FilterIndex = 1
                 .InitialDirectory = CurDir()
-                .RestoreDirectory = False
+                .RestoreDirectory = True
                 ' Call ShowDialog.   
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     FileCopy(.FileName, strMenuGroup)        '原来的文件.FileName,当前文件夹名
