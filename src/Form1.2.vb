@@ -6,8 +6,8 @@ Partial Public Class Form1
     '------------------------------1组音效菜单文件名称----------------------------------
     Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         ' Every fixed-sound button builds its path from CurDir(), the process current directory at
-        ' the moment of the click, not from a stored folder. If a file dialog has moved the
-        ' current directory, these paths point at the new folder.
+        ' the moment of the click, not from a stored folder. The custom-sound dialogs restore the
+        ' current directory, so a file picked elsewhere does not move these paths.
         PlayByName(CurDir() & "\tuolaji.mp3")
     End Sub
 
