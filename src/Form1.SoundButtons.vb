@@ -585,7 +585,7 @@ Partial Public Class Form1
 
         ' The name is built the same way as in Button172_Click, so both handlers work on the same
         ' file. For example, Button180 gives CurDir() & "\180.mp3".
-        Dim strMenuGroup As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
+        Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             Dim FileName As String = ""
@@ -602,7 +602,7 @@ Partial Public Class Form1
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     ' The chosen file is copied to the name the left click plays, so the next left
                     ' click plays the new choice. On Cancel the file stays as it was.
-                    FileCopy(.FileName, strMenuGroup)        '原来的文件.FileName,当前文件夹名
+                    FileCopy(.FileName, strFileName)        '原来的文件.FileName,当前文件夹名
                 End If
             End With
         End If
@@ -655,7 +655,7 @@ Partial Public Class Form1
 
         ' This uses the same Mid offset as SelfDefine1_Click, so that both handlers refer to one
         ' file.
-        Dim strMenuGroup As String = CurDir() & "\" & Mid(sender.name.ToString, 2) & ".mp3"
+        Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 2) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             Dim FileName As String = ""
@@ -671,7 +671,7 @@ Partial Public Class Form1
                 ' Call ShowDialog.   
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     ' On Cancel the existing file is left as it is.
-                    FileCopy(.FileName, strMenuGroup)        '原来的文件.FileName,当前文件夹名
+                    FileCopy(.FileName, strFileName)        '原来的文件.FileName,当前文件夹名
                 End If
             End With
         End If
@@ -697,7 +697,7 @@ Partial Public Class Form1
     ''' buttons. The target name is taken from the button name, as in Button172_MouseUp.
     ''' </summary>
     Private Sub Button58_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button58.MouseUp, Button59.MouseUp, Button60.MouseUp
-        Dim strMenuGroup As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
+        Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             Dim FileName As String = ""
@@ -712,7 +712,7 @@ Partial Public Class Form1
                 .RestoreDirectory = True
                 ' Call ShowDialog.   
                 If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                    FileCopy(.FileName, strMenuGroup)        '原来的文件.FileName,当前文件夹名
+                    FileCopy(.FileName, strFileName)        '原来的文件.FileName,当前文件夹名
                 End If
             End With
         End If
