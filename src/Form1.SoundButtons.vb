@@ -546,7 +546,6 @@ Partial Public Class Form1
         ' A click on a button with no file only copies the chosen file and plays nothing. The next
         ' click plays it.
         If (Not File.Exists(strFileName)) Then      '如果文件不存在
-            Dim FileName As String = ""
             With OpenFile1
                 ' Set validate names and check file exists to true
                 .CheckFileExists = True
@@ -588,7 +587,6 @@ Partial Public Class Form1
         Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
-            Dim FileName As String = ""
             With OpenFile1
                 ' Set validate names and check file exists to true
                 .CheckFileExists = True
@@ -624,7 +622,6 @@ Partial Public Class Form1
         ' As with the numbered buttons, a click with no file only copies the chosen file, and the
         ' next click plays it.
         If (Not File.Exists(strFileName)) Then      '如果文件不存在
-            Dim FileName As String = ""
             With OpenFile1
                 ' Set validate names and check file exists to true
                 .CheckFileExists = True
@@ -658,7 +655,6 @@ Partial Public Class Form1
         Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 2) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
-            Dim FileName As String = ""
             With OpenFile1
                 ' Set validate names and check file exists to true
                 .CheckFileExists = True
@@ -700,7 +696,6 @@ Partial Public Class Form1
         Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
-            Dim FileName As String = ""
             With OpenFile1
                 ' Set validate names and check file exists to true
                 .CheckFileExists = True
