@@ -535,7 +535,7 @@ Partial Public Class Form1
         Dim strFileName As String
         ' Name is read late-bound from sender, which needs Option Strict Off. Every control in the
         ' list must expose Name.
-        strFileName = sender.name.ToString
+        strFileName = sender.name
         ' Mid is one-based, so starting at 7 drops the six letters "Button". For example,
         ' Button172 becomes "172" and the file becomes CurDir() & "\172.mp3". This only works
         ' while every control in the list keeps a name that starts with "Button".
@@ -584,7 +584,7 @@ Partial Public Class Form1
 
         ' The name is built the same way as in Button172_Click, so both handlers work on the same
         ' file. For example, Button180 gives CurDir() & "\180.mp3".
-        Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
+        Dim strFileName As String = CurDir() & "\" & Mid(sender.name, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             With OpenFile1
@@ -613,7 +613,7 @@ Partial Public Class Form1
     Private Sub SelfDefine1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelfDefine1.Click
 
         Dim strFileName As String
-        strFileName = sender.name.ToString
+        strFileName = sender.name
         ' Starting at 2 drops only the first character. SelfDefine1 becomes "elfDefine1", so the
         ' file is CurDir() & "\elfDefine1.mp3". SelfDefine1_MouseUp must keep the same offset, or
         ' the two handlers will work on different files.
@@ -652,7 +652,7 @@ Partial Public Class Form1
 
         ' This uses the same Mid offset as SelfDefine1_Click, so that both handlers refer to one
         ' file.
-        Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 2) & ".mp3"
+        Dim strFileName As String = CurDir() & "\" & Mid(sender.name, 2) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             With OpenFile1
@@ -693,7 +693,7 @@ Partial Public Class Form1
     ''' buttons. The target name is taken from the button name, as in Button172_MouseUp.
     ''' </summary>
     Private Sub Button58_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button58.MouseUp, Button59.MouseUp, Button60.MouseUp
-        Dim strFileName As String = CurDir() & "\" & Mid(sender.name.ToString, 7) & ".mp3"
+        Dim strFileName As String = CurDir() & "\" & Mid(sender.name, 7) & ".mp3"
         If (e.Button = MouseButtons.Right) Then
             '强制用户重新选择文件
             With OpenFile1
